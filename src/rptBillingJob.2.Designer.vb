@@ -1,0 +1,539 @@
+Partial Public Class rptBillingJob
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart2()
+        Dim XrSummary1 As DevExpress.XtraReports.UI.XRSummary = New DevExpress.XtraReports.UI.XRSummary()
+        Dim XrSummary2 As DevExpress.XtraReports.UI.XRSummary = New DevExpress.XtraReports.UI.XRSummary()
+        Dim XrSummary3 As DevExpress.XtraReports.UI.XRSummary = New DevExpress.XtraReports.UI.XRSummary()
+        Me.RowBillingAddress3.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 96.0!)
+        Me.RowBillingAddress3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        Me.RowBillingAddress3.Weight = 0.25R
+        Me.CellBillingSuburb.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BillTo.Suburb")})
+        Me.CellBillingSuburb.Dpi = 254.0!
+        Me.CellBillingSuburb.Name = "CellBillingSuburb"
+        Me.CellBillingSuburb.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.CellBillingSuburb.StyleName = "LabelData"
+        Me.CellBillingSuburb.Text = "CellBillingSuburb"
+        Me.CellBillingSuburb.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        Me.CellBillingSuburb.Weight = 0.6273525721455459R
+        Me.CellBillingState.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BillTo.State")})
+        Me.CellBillingState.Dpi = 254.0!
+        Me.CellBillingState.Name = "CellBillingState"
+        Me.CellBillingState.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.CellBillingState.StyleName = "LabelData"
+        Me.CellBillingState.Text = "CellBillingState"
+        Me.CellBillingState.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        Me.CellBillingState.Weight = 0.16311166875784192R
+        Me.CellBillingPostCode.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BillTo.PostCode")})
+        Me.CellBillingPostCode.Dpi = 254.0!
+        Me.CellBillingPostCode.Name = "CellBillingPostCode"
+        Me.CellBillingPostCode.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.CellBillingPostCode.StyleName = "LabelData"
+        Me.CellBillingPostCode.Text = "CellBillingPostCode"
+        Me.CellBillingPostCode.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        Me.CellBillingPostCode.Weight = 0.2095357590966123R
+        Me.XrLabel23.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Dealer.ABN", "ABN: {0:}")})
+        Me.XrLabel23.Dpi = 254.0!
+        Me.XrLabel23.LocationFloat = New DevExpress.Utils.PointFloat(550.3958!, 74.00001!)
+        Me.XrLabel23.Name = "XrLabel23"
+        Me.XrLabel23.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel23.SizeF = New System.Drawing.SizeF(389.0!, 56.0!)
+        Me.XrLabel23.StyleName = "LabelTitle"
+        Me.XrLabel23.Text = "XrLabel23"
+        Me.XrLabel23.TextAlignment = DevExpress.XtraPrinting.TextAlignment.BottomLeft
+        Me.XrLabel20.Dpi = 254.0!
+        Me.XrLabel20.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Underline)
+        Me.XrLabel20.LocationFloat = New DevExpress.Utils.PointFloat(1055.0!, 276.0!)
+        Me.XrLabel20.Name = "XrLabel20"
+        Me.XrLabel20.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel20.SizeF = New System.Drawing.SizeF(254.0!, 55.0!)
+        Me.XrLabel20.Text = "Site:"
+        Me.XrLabel20.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        Me.XrLabel5.Dpi = 254.0!
+        Me.XrLabel5.LocationFloat = New DevExpress.Utils.PointFloat(1259.0!, 19.0!)
+        Me.XrLabel5.Name = "XrLabel5"
+        Me.XrLabel5.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel5.SizeF = New System.Drawing.SizeF(260.0!, 55.0!)
+        Me.XrLabel5.StyleName = "LabelTitle"
+        Me.XrLabel5.Text = "Job #:"
+        Me.XrLabel5.TextAlignment = DevExpress.XtraPrinting.TextAlignment.BottomRight
+        Me.lblClientReference.Dpi = 254.0!
+        Me.lblClientReference.LocationFloat = New DevExpress.Utils.PointFloat(1519.0!, 130.0!)
+        Me.lblClientReference.Name = "lblClientReference"
+        Me.lblClientReference.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.lblClientReference.SizeF = New System.Drawing.SizeF(352.0!, 55.0!)
+        Me.lblClientReference.StyleName = "LabelData"
+        Me.lblClientReference.Text = "[ClientReference]"
+        Me.lblClientReference.TextAlignment = DevExpress.XtraPrinting.TextAlignment.BottomRight
+        Me.XrLabel27.Dpi = 254.0!
+        Me.XrLabel27.LocationFloat = New DevExpress.Utils.PointFloat(1222.0!, 74.0!)
+        Me.XrLabel27.Name = "XrLabel27"
+        Me.XrLabel27.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel27.SizeF = New System.Drawing.SizeF(297.0!, 55.0!)
+        Me.XrLabel27.StyleName = "LabelTitle"
+        Me.XrLabel27.Text = "Type:"
+        Me.XrLabel27.TextAlignment = DevExpress.XtraPrinting.TextAlignment.BottomRight
+        Me.XrLabel1.Dpi = 254.0!
+        Me.XrLabel1.Font = New System.Drawing.Font("Tahoma", 14.0!, System.Drawing.FontStyle.Bold)
+        Me.XrLabel1.LocationFloat = New DevExpress.Utils.PointFloat(0.0!, 0.0!)
+        Me.XrLabel1.Name = "XrLabel1"
+        Me.XrLabel1.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrLabel1.SizeF = New System.Drawing.SizeF(833.0!, 56.0!)
+        Me.XrLabel1.Text = "Internal Job Billing Report"
+        Me.XrLabel1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        Me.TopMarginBand1.Dpi = 254.0!
+        Me.TopMarginBand1.HeightF = 69.0!
+        Me.TopMarginBand1.Name = "TopMarginBand1"
+        Me.BottomMarginBand1.Dpi = 254.0!
+        Me.BottomMarginBand1.HeightF = 69.0!
+        Me.BottomMarginBand1.Name = "BottomMarginBand1"
+        Me.MaterialReport.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.MaterialDetail, Me.GroupHeader2, Me.GroupFooter1})
+        Me.MaterialReport.DataMember = "Materials"
+        Me.MaterialReport.DataSource = Me.xpcDesign
+        Me.MaterialReport.Dpi = 254.0!
+        Me.MaterialReport.Level = 1
+        Me.MaterialReport.Name = "MaterialReport"
+        Me.MaterialReport.PrintOnEmptyDataSource = False
+        Me.MaterialDetail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrTable5})
+        Me.MaterialDetail.Dpi = 254.0!
+        Me.MaterialDetail.HeightF = 112.0!
+        Me.MaterialDetail.Name = "MaterialDetail"
+        Me.XrTable5.Dpi = 254.0!
+        Me.XrTable5.LocationFloat = New DevExpress.Utils.PointFloat(17.99979!, 0.0!)
+        Me.XrTable5.Name = "XrTable5"
+        Me.XrTable5.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 96.0!)
+        Me.XrTable5.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow5, Me.XrTableRow21})
+        Me.XrTable5.SizeF = New System.Drawing.SizeF(1834.0!, 112.0!)
+        Me.XrTable5.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        Me.XrTableRow5.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell72, Me.MaterialCellUnitCost, Me.MaterialCellUnitSell, Me.MaterialCellQuantity, Me.MaterialCellTotalCost, Me.MaterialTotalSell})
+        Me.XrTableRow5.Dpi = 254.0!
+        Me.XrTableRow5.Name = "XrTableRow5"
+        Me.XrTableRow5.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 96.0!)
+        Me.XrTableRow5.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        Me.XrTableRow5.Weight = 1.0R
+        Me.XrTableCell72.BorderColor = System.Drawing.Color.Silver
+        Me.XrTableCell72.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.XrTableCell72.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Materials.PartCode")})
+        Me.XrTableCell72.Dpi = 254.0!
+        Me.XrTableCell72.Font = New System.Drawing.Font("Tahoma", 9.75!)
+        Me.XrTableCell72.Name = "XrTableCell72"
+        Me.XrTableCell72.StylePriority.UseBorderColor = False
+        Me.XrTableCell72.StylePriority.UseBorders = False
+        Me.XrTableCell72.StylePriority.UseFont = False
+        Me.XrTableCell72.StylePriority.UseTextAlignment = False
+        Me.XrTableCell72.Text = "Part Code"
+        Me.XrTableCell72.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        Me.XrTableCell72.Weight = 0.3837924388835122R
+        Me.MaterialCellUnitCost.BorderColor = System.Drawing.Color.Silver
+        Me.MaterialCellUnitCost.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.MaterialCellUnitCost.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Materials.UnitCostPrice", "{0:c2}")})
+        Me.MaterialCellUnitCost.Dpi = 254.0!
+        Me.MaterialCellUnitCost.Name = "MaterialCellUnitCost"
+        Me.MaterialCellUnitCost.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.MaterialCellUnitCost.StyleName = "LabelData"
+        Me.MaterialCellUnitCost.StylePriority.UseBorderColor = False
+        Me.MaterialCellUnitCost.StylePriority.UseBorders = False
+        Me.MaterialCellUnitCost.Text = "MaterialCellUnitCost"
+        Me.MaterialCellUnitCost.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        Me.MaterialCellUnitCost.Weight = 0.1350359073138645R
+        Me.MaterialCellUnitSell.BorderColor = System.Drawing.Color.Silver
+        Me.MaterialCellUnitSell.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.MaterialCellUnitSell.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Materials.UnitSellPrice", "{0:c2}")})
+        Me.MaterialCellUnitSell.Dpi = 254.0!
+        Me.MaterialCellUnitSell.Name = "MaterialCellUnitSell"
+        Me.MaterialCellUnitSell.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.MaterialCellUnitSell.StyleName = "LabelData"
+        Me.MaterialCellUnitSell.StylePriority.UseBorderColor = False
+        Me.MaterialCellUnitSell.StylePriority.UseBorders = False
+        Me.MaterialCellUnitSell.Text = "MaterialCellUnitSell"
+        Me.MaterialCellUnitSell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        Me.MaterialCellUnitSell.Weight = 0.15103605143904483R
+        Me.MaterialCellQuantity.BorderColor = System.Drawing.Color.Silver
+        Me.MaterialCellQuantity.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.MaterialCellQuantity.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Materials.Quantity")})
+        Me.MaterialCellQuantity.Dpi = 254.0!
+        Me.MaterialCellQuantity.Name = "MaterialCellQuantity"
+        Me.MaterialCellQuantity.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.MaterialCellQuantity.StyleName = "LabelData"
+        Me.MaterialCellQuantity.StylePriority.UseBorderColor = False
+        Me.MaterialCellQuantity.StylePriority.UseBorders = False
+        Me.MaterialCellQuantity.Text = "MaterialCellQuantity"
+        Me.MaterialCellQuantity.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me.MaterialCellQuantity.Weight = 0.05607578246124604R
+        Me.MaterialCellTotalCost.BorderColor = System.Drawing.Color.Silver
+        Me.MaterialCellTotalCost.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.MaterialCellTotalCost.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Materials.TotalCostPrice", "{0:c2}")})
+        Me.MaterialCellTotalCost.Dpi = 254.0!
+        Me.MaterialCellTotalCost.Name = "MaterialCellTotalCost"
+        Me.MaterialCellTotalCost.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.MaterialCellTotalCost.StyleName = "LabelData"
+        Me.MaterialCellTotalCost.StylePriority.UseBorderColor = False
+        Me.MaterialCellTotalCost.StylePriority.UseBorders = False
+        Me.MaterialCellTotalCost.Text = "MaterialCellTotalCost"
+        Me.MaterialCellTotalCost.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        Me.MaterialCellTotalCost.Weight = 0.13473181484707758R
+        Me.MaterialTotalSell.BorderColor = System.Drawing.Color.Silver
+        Me.MaterialTotalSell.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.MaterialTotalSell.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Materials.TotalSellPrice", "{0:c2}")})
+        Me.MaterialTotalSell.Dpi = 254.0!
+        Me.MaterialTotalSell.Name = "MaterialTotalSell"
+        Me.MaterialTotalSell.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.MaterialTotalSell.StyleName = "LabelData"
+        Me.MaterialTotalSell.StylePriority.UseBorderColor = False
+        Me.MaterialTotalSell.StylePriority.UseBorders = False
+        Me.MaterialTotalSell.Text = "MaterialTotalSell"
+        Me.MaterialTotalSell.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        Me.MaterialTotalSell.Weight = 0.13932800505525472R
+        Me.XrTableRow21.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell15, Me.XrTableCell26})
+        Me.XrTableRow21.Dpi = 254.0!
+        Me.XrTableRow21.Name = "XrTableRow21"
+        Me.XrTableRow21.Weight = 1.0R
+        Me.XrTableCell15.BorderColor = System.Drawing.Color.Silver
+        Me.XrTableCell15.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
+        Me.XrTableCell15.Dpi = 254.0!
+        Me.XrTableCell15.Font = New System.Drawing.Font("Tahoma", 9.75!)
+        Me.XrTableCell15.Name = "XrTableCell15"
+        Me.XrTableCell15.StylePriority.UseBorderColor = False
+        Me.XrTableCell15.StylePriority.UseBorders = False
+        Me.XrTableCell15.StylePriority.UseFont = False
+        Me.XrTableCell15.Text = "Description:"
+        Me.XrTableCell15.Weight = 0.12539291646197803R
+        Me.XrTableCell26.BorderColor = System.Drawing.Color.Silver
+        Me.XrTableCell26.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
+        Me.XrTableCell26.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Materials.Description")})
+        Me.XrTableCell26.Dpi = 254.0!
+        Me.XrTableCell26.Font = New System.Drawing.Font("Tahoma", 9.75!)
+        Me.XrTableCell26.Name = "XrTableCell26"
+        Me.XrTableCell26.StylePriority.UseBorderColor = False
+        Me.XrTableCell26.StylePriority.UseBorders = False
+        Me.XrTableCell26.StylePriority.UseFont = False
+        Me.XrTableCell26.Text = "XrTableCell26"
+        Me.XrTableCell26.Weight = 0.8746070835380219R
+        Me.GroupHeader2.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrTable4})
+        Me.GroupHeader2.Dpi = 254.0!
+        Me.GroupHeader2.HeightF = 135.0001!
+        Me.GroupHeader2.Name = "GroupHeader2"
+        Me.XrTable4.Dpi = 254.0!
+        Me.XrTable4.LocationFloat = New DevExpress.Utils.PointFloat(17.99979!, 25.00009!)
+        Me.XrTable4.Name = "XrTable4"
+        Me.XrTable4.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 96.0!)
+        Me.XrTable4.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow4, Me.XrTableRow22})
+        Me.XrTable4.SizeF = New System.Drawing.SizeF(1834.0!, 110.0!)
+        Me.XrTable4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        Me.XrTableRow4.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell3})
+        Me.XrTableRow4.Dpi = 254.0!
+        Me.XrTableRow4.Name = "XrTableRow4"
+        Me.XrTableRow4.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 96.0!)
+        Me.XrTableRow4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        Me.XrTableRow4.Weight = 1.0R
+        Me.XrTableCell3.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.XrTableCell3.Dpi = 254.0!
+        Me.XrTableCell3.Font = New System.Drawing.Font("Tahoma", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.XrTableCell3.Name = "XrTableCell3"
+        Me.XrTableCell3.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrTableCell3.StyleName = "LabelTitle"
+        Me.XrTableCell3.StylePriority.UseBorders = False
+        Me.XrTableCell3.StylePriority.UseFont = False
+        Me.XrTableCell3.StylePriority.UseTextAlignment = False
+        Me.XrTableCell3.Text = "Job Materials:"
+        Me.XrTableCell3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.BottomLeft
+        Me.XrTableCell3.Weight = 1.0R
+        Me.XrTableRow22.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell82, Me.XrTableCell83, Me.XrTableCell84, Me.XrTableCell85, Me.XrTableCell86, Me.XrTableCell87})
+        Me.XrTableRow22.Dpi = 254.0!
+        Me.XrTableRow22.Name = "XrTableRow22"
+        Me.XrTableRow22.Weight = 1.0R
+        Me.XrTableCell82.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
+        Me.XrTableCell82.Dpi = 254.0!
+        Me.XrTableCell82.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.XrTableCell82.ForeColor = System.Drawing.Color.DimGray
+        Me.XrTableCell82.Name = "XrTableCell82"
+        Me.XrTableCell82.StylePriority.UseBorders = False
+        Me.XrTableCell82.StylePriority.UseFont = False
+        Me.XrTableCell82.StylePriority.UseForeColor = False
+        Me.XrTableCell82.StylePriority.UseTextAlignment = False
+        Me.XrTableCell82.Text = "Part Code"
+        Me.XrTableCell82.TextAlignment = DevExpress.XtraPrinting.TextAlignment.BottomLeft
+        Me.XrTableCell82.Weight = 0.38379233752021435R
+        Me.XrTableCell83.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
+        Me.XrTableCell83.Dpi = 254.0!
+        Me.XrTableCell83.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.XrTableCell83.ForeColor = System.Drawing.Color.DimGray
+        Me.XrTableCell83.Name = "XrTableCell83"
+        Me.XrTableCell83.StylePriority.UseBorders = False
+        Me.XrTableCell83.StylePriority.UseFont = False
+        Me.XrTableCell83.StylePriority.UseForeColor = False
+        Me.XrTableCell83.StylePriority.UseTextAlignment = False
+        Me.XrTableCell83.Text = "Unit Cost"
+        Me.XrTableCell83.TextAlignment = DevExpress.XtraPrinting.TextAlignment.BottomRight
+        Me.XrTableCell83.Weight = 0.13503600882850786R
+        Me.XrTableCell84.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
+        Me.XrTableCell84.Dpi = 254.0!
+        Me.XrTableCell84.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.XrTableCell84.ForeColor = System.Drawing.Color.DimGray
+        Me.XrTableCell84.Name = "XrTableCell84"
+        Me.XrTableCell84.StylePriority.UseBorders = False
+        Me.XrTableCell84.StylePriority.UseFont = False
+        Me.XrTableCell84.StylePriority.UseForeColor = False
+        Me.XrTableCell84.StylePriority.UseTextAlignment = False
+        Me.XrTableCell84.Text = "Unit Sell"
+        Me.XrTableCell84.TextAlignment = DevExpress.XtraPrinting.TextAlignment.BottomRight
+        Me.XrTableCell84.Weight = 0.1510363474102832R
+        Me.XrTableCell85.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
+        Me.XrTableCell85.Dpi = 254.0!
+        Me.XrTableCell85.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.XrTableCell85.ForeColor = System.Drawing.Color.DimGray
+        Me.XrTableCell85.Name = "XrTableCell85"
+        Me.XrTableCell85.StylePriority.UseBorders = False
+        Me.XrTableCell85.StylePriority.UseFont = False
+        Me.XrTableCell85.StylePriority.UseForeColor = False
+        Me.XrTableCell85.StylePriority.UseTextAlignment = False
+        Me.XrTableCell85.Text = "Qty"
+        Me.XrTableCell85.TextAlignment = DevExpress.XtraPrinting.TextAlignment.BottomCenter
+        Me.XrTableCell85.Weight = 0.05607551752438833R
+        Me.XrTableCell86.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
+        Me.XrTableCell86.Dpi = 254.0!
+        Me.XrTableCell86.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.XrTableCell86.ForeColor = System.Drawing.Color.DimGray
+        Me.XrTableCell86.Name = "XrTableCell86"
+        Me.XrTableCell86.StylePriority.UseBorders = False
+        Me.XrTableCell86.StylePriority.UseFont = False
+        Me.XrTableCell86.StylePriority.UseForeColor = False
+        Me.XrTableCell86.StylePriority.UseTextAlignment = False
+        Me.XrTableCell86.Text = "Total Cost"
+        Me.XrTableCell86.TextAlignment = DevExpress.XtraPrinting.TextAlignment.BottomRight
+        Me.XrTableCell86.Weight = 0.13473168310397143R
+        Me.XrTableCell87.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
+        Me.XrTableCell87.Dpi = 254.0!
+        Me.XrTableCell87.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.XrTableCell87.ForeColor = System.Drawing.Color.DimGray
+        Me.XrTableCell87.Name = "XrTableCell87"
+        Me.XrTableCell87.StylePriority.UseBorders = False
+        Me.XrTableCell87.StylePriority.UseFont = False
+        Me.XrTableCell87.StylePriority.UseForeColor = False
+        Me.XrTableCell87.StylePriority.UseTextAlignment = False
+        Me.XrTableCell87.Text = "Total Sell"
+        Me.XrTableCell87.TextAlignment = DevExpress.XtraPrinting.TextAlignment.BottomRight
+        Me.XrTableCell87.Weight = 0.13932810561263478R
+        Me.GroupFooter1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrTable1})
+        Me.GroupFooter1.Dpi = 254.0!
+        Me.GroupFooter1.HeightF = 98.0!
+        Me.GroupFooter1.Name = "GroupFooter1"
+        Me.XrTable1.Dpi = 254.0!
+        Me.XrTable1.LocationFloat = New DevExpress.Utils.PointFloat(17.99979!, 0.0!)
+        Me.XrTable1.Name = "XrTable1"
+        Me.XrTable1.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 96.0!)
+        Me.XrTable1.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow1})
+        Me.XrTable1.SizeF = New System.Drawing.SizeF(1834.0!, 56.0!)
+        Me.XrTable1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        Me.XrTableRow1.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell4, Me.XrTableCell5, Me.XrTableCell11, Me.XrTableCell12})
+        Me.XrTableRow1.Dpi = 254.0!
+        Me.XrTableRow1.Name = "XrTableRow1"
+        Me.XrTableRow1.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 96.0!)
+        Me.XrTableRow1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        Me.XrTableRow1.Weight = 1.0R
+        Me.XrTableCell4.Dpi = 254.0!
+        Me.XrTableCell4.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.XrTableCell4.Name = "XrTableCell4"
+        Me.XrTableCell4.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrTableCell4.StyleName = "LabelData"
+        Me.XrTableCell4.StylePriority.UseFont = False
+        Me.XrTableCell4.Text = "Total:"
+        Me.XrTableCell4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        Me.XrTableCell4.Weight = 0.6698645307556282R
+        Me.XrTableCell5.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Materials.Quantity")})
+        Me.XrTableCell5.Dpi = 254.0!
+        Me.XrTableCell5.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.XrTableCell5.Name = "XrTableCell5"
+        Me.XrTableCell5.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrTableCell5.StyleName = "LabelData"
+        Me.XrTableCell5.StylePriority.UseFont = False
+        XrSummary1.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
+        Me.XrTableCell5.Summary = XrSummary1
+        Me.XrTableCell5.Text = "XrTableCell5"
+        Me.XrTableCell5.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me.XrTableCell5.Weight = 0.05607564934203939R
+        Me.XrTableCell11.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Materials.TotalCostPrice")})
+        Me.XrTableCell11.Dpi = 254.0!
+        Me.XrTableCell11.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.XrTableCell11.Name = "XrTableCell11"
+        Me.XrTableCell11.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrTableCell11.StyleName = "LabelData"
+        Me.XrTableCell11.StylePriority.UseFont = False
+        XrSummary2.FormatString = "{0:c2}"
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
+        Me.XrTableCell11.Summary = XrSummary2
+        Me.XrTableCell11.Text = "XrTableCell11"
+        Me.XrTableCell11.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        Me.XrTableCell11.Weight = 0.13473181484707758R
+        Me.XrTableCell12.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Materials.TotalSellPrice")})
+        Me.XrTableCell12.Dpi = 254.0!
+        Me.XrTableCell12.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.XrTableCell12.Name = "XrTableCell12"
+        Me.XrTableCell12.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrTableCell12.StyleName = "LabelData"
+        Me.XrTableCell12.StylePriority.UseFont = False
+        XrSummary3.FormatString = "{0:c2}"
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
+        Me.XrTableCell12.Summary = XrSummary3
+        Me.XrTableCell12.Text = "XrTableCell12"
+        Me.XrTableCell12.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        Me.XrTableCell12.Weight = 0.13932800505525472R
+        Me.xpcDesign.LoadingEnabled = False
+        Me.xpcDesign.ObjectType = GetType(Global.Expand.Data.Objects.Job)
+        Me.SaleReport.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.Detail1, Me.SaleMaterialReport, Me.GroupFooter5})
+        Me.SaleReport.DataMember = "Sale"
+        Me.SaleReport.DataSource = Me.xpcDesign
+        Me.SaleReport.Dpi = 254.0!
+        Me.SaleReport.Level = 3
+        Me.SaleReport.Name = "SaleReport"
+        Me.SaleReport.PrintOnEmptyDataSource = False
+        Me.Detail1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrTable7})
+        Me.Detail1.Dpi = 254.0!
+        Me.Detail1.HeightF = 123.2292!
+        Me.Detail1.Name = "Detail1"
+        Me.XrTable7.Borders = CType((((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
+            Or DevExpress.XtraPrinting.BorderSide.Right) _
+            Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.XrTable7.Dpi = 254.0!
+        Me.XrTable7.LocationFloat = New DevExpress.Utils.PointFloat(17.99979!, 13.22917!)
+        Me.XrTable7.Name = "XrTable7"
+        Me.XrTable7.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 96.0!)
+        Me.XrTable7.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow7, Me.XrTableRow15})
+        Me.XrTable7.SizeF = New System.Drawing.SizeF(1834.0!, 110.0!)
+        Me.XrTable7.StylePriority.UseBorders = False
+        Me.XrTable7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        Me.XrTableRow7.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell32, Me.XrTableCell31})
+        Me.XrTableRow7.Dpi = 254.0!
+        Me.XrTableRow7.Name = "XrTableRow7"
+        Me.XrTableRow7.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 96.0!)
+        Me.XrTableRow7.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        Me.XrTableRow7.Weight = 1.0R
+        Me.XrTableCell32.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.XrTableCell32.CanShrink = True
+        Me.XrTableCell32.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Sale.ID")})
+        Me.XrTableCell32.Dpi = 254.0!
+        Me.XrTableCell32.Font = New System.Drawing.Font("Tahoma", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.XrTableCell32.Name = "XrTableCell32"
+        Me.XrTableCell32.StyleName = "LabelTitle"
+        Me.XrTableCell32.StylePriority.UseBorders = False
+        Me.XrTableCell32.StylePriority.UseFont = False
+        Me.XrTableCell32.Text = "XrTableCell32"
+        Me.XrTableCell32.Weight = 0.09915795840765178R
+        Me.XrTableCell31.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.XrTableCell31.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Sale.Category.Title", "Sale Details: {0}")})
+        Me.XrTableCell31.Dpi = 254.0!
+        Me.XrTableCell31.Font = New System.Drawing.Font("Tahoma", 11.0!, System.Drawing.FontStyle.Bold)
+        Me.XrTableCell31.Name = "XrTableCell31"
+        Me.XrTableCell31.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrTableCell31.StyleName = "LabelTitle"
+        Me.XrTableCell31.StylePriority.UseBorders = False
+        Me.XrTableCell31.StylePriority.UseFont = False
+        Me.XrTableCell31.Text = "Sale Details"
+        Me.XrTableCell31.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        Me.XrTableCell31.Weight = 0.9008420415923483R
+        Me.XrTableRow15.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell63, Me.XrTableCell65, Me.XrTableCell64})
+        Me.XrTableRow15.Dpi = 254.0!
+        Me.XrTableRow15.Name = "XrTableRow15"
+        Me.XrTableRow15.Weight = 1.0R
+        Me.XrTableCell63.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
+        Me.XrTableCell63.Dpi = 254.0!
+        Me.XrTableCell63.Name = "XrTableCell63"
+        Me.XrTableCell63.StyleName = "LabelData"
+        Me.XrTableCell63.StylePriority.UseBorders = False
+        Me.XrTableCell63.Weight = 0.5363626090591231R
+        Me.XrTableCell65.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
+        Me.XrTableCell65.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Sale.SalePerson.Fullname", "Sale Person: {0:c2}")})
+        Me.XrTableCell65.Dpi = 254.0!
+        Me.XrTableCell65.Name = "XrTableCell65"
+        Me.XrTableCell65.StyleName = "LabelData"
+        Me.XrTableCell65.StylePriority.UseBorders = False
+        Me.XrTableCell65.StylePriority.UseTextAlignment = False
+        Me.XrTableCell65.Text = "[TotalSalePrice]"
+        Me.XrTableCell65.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me.XrTableCell65.Weight = 0.2455720482429008R
+        Me.XrTableCell64.Borders = DevExpress.XtraPrinting.BorderSide.Bottom
+        Me.XrTableCell64.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Sale.TotalSalePrice", "Sale Price: {0:c2}")})
+        Me.XrTableCell64.Dpi = 254.0!
+        Me.XrTableCell64.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold)
+        Me.XrTableCell64.Name = "XrTableCell64"
+        Me.XrTableCell64.StyleName = "LabelData"
+        Me.XrTableCell64.StylePriority.UseBorders = False
+        Me.XrTableCell64.StylePriority.UseFont = False
+        Me.XrTableCell64.StylePriority.UseTextAlignment = False
+        Me.XrTableCell64.Text = "[SalePerson.Fullname]"
+        Me.XrTableCell64.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        Me.XrTableCell64.Weight = 0.21806534269797603R
+        Me.SaleMaterialReport.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.Detail2, Me.GroupHeader1, Me.GroupFooter2})
+        Me.SaleMaterialReport.DataMember = "Sale.Materials"
+        Me.SaleMaterialReport.DataSource = Me.xpcDesign
+        Me.SaleMaterialReport.Dpi = 254.0!
+        Me.SaleMaterialReport.Level = 0
+        Me.SaleMaterialReport.Name = "SaleMaterialReport"
+        Me.Detail2.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrTable3})
+        Me.Detail2.Dpi = 254.0!
+        Me.Detail2.HeightF = 114.4201!
+        Me.Detail2.Name = "Detail2"
+        Me.XrTable3.Dpi = 254.0!
+        Me.XrTable3.LocationFloat = New DevExpress.Utils.PointFloat(17.99979!, 2.420072!)
+        Me.XrTable3.Name = "XrTable3"
+        Me.XrTable3.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 96.0!)
+        Me.XrTable3.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow3, Me.XrTableRow19})
+        Me.XrTable3.SizeF = New System.Drawing.SizeF(1834.0!, 112.0!)
+        Me.XrTable3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        Me.XrTableRow3.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell74, Me.XrTableCell20, Me.XrTableCell21, Me.XrTableCell22, Me.XrTableCell23, Me.XrTableCell24})
+        Me.XrTableRow3.Dpi = 254.0!
+        Me.XrTableRow3.Name = "XrTableRow3"
+        Me.XrTableRow3.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 96.0!)
+        Me.XrTableRow3.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        Me.XrTableRow3.Weight = 1.0R
+        Me.XrTableCell74.BorderColor = System.Drawing.Color.Silver
+        Me.XrTableCell74.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.XrTableCell74.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Sale.Materials.PartCode")})
+        Me.XrTableCell74.Dpi = 254.0!
+        Me.XrTableCell74.Font = New System.Drawing.Font("Tahoma", 9.75!)
+        Me.XrTableCell74.Name = "XrTableCell74"
+        Me.XrTableCell74.StylePriority.UseBorderColor = False
+        Me.XrTableCell74.StylePriority.UseBorders = False
+        Me.XrTableCell74.StylePriority.UseFont = False
+        Me.XrTableCell74.StylePriority.UseTextAlignment = False
+        Me.XrTableCell74.Text = "XrTableCell74"
+        Me.XrTableCell74.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        Me.XrTableCell74.Weight = 0.3835871974596305R
+        Me.XrTableCell20.BorderColor = System.Drawing.Color.Silver
+        Me.XrTableCell20.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.XrTableCell20.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Sale.Materials.UnitCostPrice", "{0:c2}")})
+        Me.XrTableCell20.Dpi = 254.0!
+        Me.XrTableCell20.Name = "XrTableCell20"
+        Me.XrTableCell20.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrTableCell20.StyleName = "LabelData"
+        Me.XrTableCell20.StylePriority.UseBorderColor = False
+        Me.XrTableCell20.StylePriority.UseBorders = False
+        Me.XrTableCell20.Text = "MaterialCellUnitCost"
+        Me.XrTableCell20.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        Me.XrTableCell20.Weight = 0.13496388388659655R
+        Me.XrTableCell21.BorderColor = System.Drawing.Color.Silver
+        Me.XrTableCell21.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.XrTableCell21.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Sale.Materials.UnitSellPrice", "{0:c2}")})
+        Me.XrTableCell21.Dpi = 254.0!
+        Me.XrTableCell21.Name = "XrTableCell21"
+        Me.XrTableCell21.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrTableCell21.StyleName = "LabelData"
+        Me.XrTableCell21.StylePriority.UseBorderColor = False
+        Me.XrTableCell21.StylePriority.UseBorders = False
+        Me.XrTableCell21.Text = "MaterialCellUnitSell"
+        Me.XrTableCell21.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
+        Me.XrTableCell21.Weight = 0.1509554264437129R
+        Me.XrTableCell22.BorderColor = System.Drawing.Color.Silver
+        Me.XrTableCell22.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.XrTableCell22.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Sale.Materials.Quantity")})
+        Me.XrTableCell22.Dpi = 254.0!
+        Me.XrTableCell22.Name = "XrTableCell22"
+        Me.XrTableCell22.Padding = New DevExpress.XtraPrinting.PaddingInfo(5, 5, 0, 0, 254.0!)
+        Me.XrTableCell22.StyleName = "LabelData"
+        Me.XrTableCell22.StylePriority.UseBorderColor = False
+        Me.XrTableCell22.StylePriority.UseBorders = False
+        Me.XrTableCell22.Text = "MaterialCellQuantity"
+    End Sub
+
+End Class

@@ -1,0 +1,67 @@
+Partial Class rptInvoiceSale
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+    Friend WithEvents Detail As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents PageHeader As DevExpress.XtraReports.UI.PageHeaderBand
+    Friend WithEvents PageFooter As DevExpress.XtraReports.UI.PageFooterBand
+    Friend WithEvents ReportFooter As DevExpress.XtraReports.UI.ReportFooterBand
+
+    Friend WithEvents lblInvoiceTotal As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblInvoiceGST As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel26 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel22 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLine3 As DevExpress.XtraReports.UI.XRLine
+    Friend WithEvents XrLine4 As DevExpress.XtraReports.UI.XRLine
+    Friend WithEvents lblInvoiceBalance As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel37 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel38 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblInvoicePayments As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents LabelData As DevExpress.XtraReports.UI.XRControlStyle
+    Friend WithEvents LabelTitle As DevExpress.XtraReports.UI.XRControlStyle
+    Friend WithEvents lblPageInfo As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents ReportTitle As DevExpress.XtraReports.UI.XRControlStyle
+    Friend WithEvents lblInvoiceTotalEx As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel8 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents SaleFooter As DevExpress.XtraReports.UI.GroupFooterBand
+    Friend WithEvents SaleHeader As DevExpress.XtraReports.UI.GroupHeaderBand
+    Friend WithEvents XrLine2 As DevExpress.XtraReports.UI.XRLine
+    Friend WithEvents XrLine6 As DevExpress.XtraReports.UI.XRLine
+    Friend WithEvents lblComment As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents TelstraGP As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel10 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents TopMarginBand1 As DevExpress.XtraReports.UI.TopMarginBand
+    Friend WithEvents BottomMarginBand1 As DevExpress.XtraReports.UI.BottomMarginBand
+    Friend WithEvents dataSale As DevExpress.Xpo.XPCollection
+    Friend WithEvents lblReference As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents TableSite As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents RowSiteCompany As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents CellSiteCompany As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents RowSiteAddress1 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents CellSiteAddress1 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents RowSiteAddress2 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents CellSiteAddress2 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents RowSiteAddress3 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents CellSiteSuburb As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents CellSiteState As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents CellSitePostCode As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents XrLine1 As DevExpress.XtraReports.UI.XRLine
+    Friend WithEvents XrLabel4 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel2 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel9 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel24 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblDate As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel19 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel5 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents lblClientReference As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents XrLabel20 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents TableBilling As DevExpress.XtraReports.UI.XRTable
+    Friend WithEvents RowBillingCompany As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents CellBillingCompany As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents RowBillingAddress1 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents CellBillingAddress1 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents RowBillingAddress2 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents CellBillingAddress2 As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents RowBillingAddress3 As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents CellBillingSuburb As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents CellBillingState As DevExpress.XtraReports.UI.XRTableCell
+End Class
