@@ -104,7 +104,7 @@ Partial Public Class rptBillingSale
     ''' Runs once per contract row. The values set here are read afterwards by the mobile-number
     ''' cell, so this must run first for the same row.
     ''' </summary>
-    Private Sub ReportContractDetail_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs)
+    Private Sub ReportContractDetail_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles MobileContractsDetail.BeforePrint
         ' Reset for every contract so a height from an earlier contract does not carry over.
         MobileContractsDetail.Height = 10
         ' Row visibility changes are batched between here and PerformLayout, which must still be

@@ -92,7 +92,7 @@ Partial Public Class rptInvoiceSale
         dataSale.Add(Sale)
     End Sub
 
-    Private Sub ReportContractDetail_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs)
+    Private Sub ReportContractDetail_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles MobileContractsDetail.BeforePrint
         ' Runs once per contract row. The height is reset before rows are hidden so it does not
         ' carry over from the previous contract.
         MobileContractsDetail.Height = 10

@@ -178,10 +178,10 @@ Public Class frmReportList
             OpenFile.DefaultExt = "bmsreport"
             OpenFile.Filter = "BMS Report|*.bmsreport"
             If OpenFile.ShowDialog = DialogResult.OK Then
-                ' The "file: " prefix marks a path to open. SelectedReport is cleared so the
+                ' The "file:" prefix marks a path to open. SelectedReport is cleared so the
                 ' caller can tell this result apart from a picked report, and the OK-button check
                 ' is bypassed.
-                ReportFileToOpen = "file: " & OpenFile.FileName
+                ReportFileToOpen = "file:" & OpenFile.FileName
                 SelectedReport = Nothing
                 Me.DialogResult = DialogResult.OK
             End If

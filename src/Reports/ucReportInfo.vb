@@ -79,7 +79,8 @@ Public Class ucReportInfo
                 chkShowInMonitor.Checked = Report.ShowInMonitor
                 chkMain.Checked = Report.ShowInMain
                 chkMainOptions.Checked = Report.ShowInMain
-                txtDataType.EditValue = Report.DataTypeDisplayName
+                txtDataType.DataBindings.Clear()
+                txtDataType.DataBindings.Add("EditValue", Report, "DataTypeDisplayName", False, DataSourceUpdateMode.Never)
                 gcRoles.DataSource = Report.Roles
                 colRoleTitle.FieldName = NameOf(ReportRole.RoleId)
                 gcCriteria.DataSource = Report.Criterias
