@@ -71,8 +71,8 @@ Public Class ReportData
         End Get
         Set(ByVal value As String)
             If Not value = fDataTypeString Then
-                ' "client" in any letter case is mapped to Entity's short name.
-                If value.ToLower = "client" Then value = GetType(Entity).Name
+                ' "client" in any letter case is mapped to Entity's full name, which the lookup below needs.
+                If value.ToLower = "client" Then value = GetType(Entity).FullName
                 fDataTypeString = value
                 ' The type is looked up by the given name in BaseObject's assembly. If no type
                 ' matches, the string is still stored but the report's datasource is left

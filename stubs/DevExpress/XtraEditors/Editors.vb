@@ -450,6 +450,7 @@ Namespace DevExpress.XtraEditors
             Set(value As Boolean)
                 If fChecked = value Then Return
                 fChecked = value
+                If value AndAlso fProperties.RadioGroupIndex >= 0 AndAlso TopLevelControl IsNot Nothing Then UncheckGroup(TopLevelControl)
                 Invalidate()
                 RaiseEvent CheckedChanged(Me, EventArgs.Empty)
                 OnEditValueChanged()
@@ -483,7 +484,16 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnClick(e As EventArgs)
             MyBase.OnClick(e)
             If CanFocus Then Focus()
-            Checked = Not Checked
+            Checked = Not Checked OrElse fProperties.RadioGroupIndex >= 0
+        End Sub
+
+        ' Check edits of one window that share a radio group index act as radio buttons.
+        Private Sub UncheckGroup(parent As Control)
+            For Each c As Control In parent.Controls
+                Dim other = TryCast(c, CheckEdit)
+                If other IsNot Nothing AndAlso other IsNot Me AndAlso other.Properties.RadioGroupIndex = fProperties.RadioGroupIndex Then other.Checked = False
+                UncheckGroup(c)
+            Next
         End Sub
 
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)

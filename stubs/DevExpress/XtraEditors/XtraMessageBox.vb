@@ -45,9 +45,9 @@ Namespace DevExpress.XtraEditors
                 Controls.Add(New PictureBox With {.Image = img.ToBitmap(), .Location = New Point(12, 12), .Size = New Size(32, 32)})
                 left = 56
             End If
-            Dim lbl As New Label With {.Name = "lblMessage", .Text = text, .AutoSize = True, .MaximumSize = New Size(420, 0), .Location = New Point(left, 14)}
+            Dim textSize = TextRenderer.MeasureText(text, Font, New Size(420, 0), TextFormatFlags.WordBreak) + New Size(8, 8)
+            Dim lbl As New Label With {.Name = "lblMessage", .Text = text, .Size = textSize, .Location = New Point(left, 14)}
             Controls.Add(lbl)
-            Dim textSize = lbl.GetPreferredSize(New Size(420, 0))
             Dim answers = AnswersFor(buttons)
             Dim top = Math.Max(56, 14 + textSize.Height + 16)
             Dim buttonsWidth = answers.Length * 81 - 6

@@ -51,8 +51,23 @@ Namespace DevExpress.XtraReports.UI
         End Property
 
         Public Sub CreateDocument()
+            ' The printed values go into the controls' Text while the document is made; afterwards
+            ' the report keeps the texts it had, so a designed report is saved as designed.
+            Dim texts = AllControls(Me).ToDictionary(Function(c) c, Function(c) c.Text)
             fPages = New ReportPrinter(Me).Print()
+            For Each kv In texts
+                kv.Key.Text = kv.Value
+            Next
         End Sub
+
+        Private Shared Iterator Function AllControls(parent As XRControl) As IEnumerable(Of XRControl)
+            For Each c As XRControl In parent.Controls
+                Yield c
+                For Each child In AllControls(c)
+                    Yield child
+                Next
+            Next
+        End Function
 
         ''' <summary>A plain preview window with the text of each page of the document.</summary>
         Public Sub ShowPreviewDialog()
