@@ -32,10 +32,10 @@ Public Class DataLayerTests
     End Sub
 
     <Fact>
-    Public Sub DataTypeString_GivesAnEmptySourceOfThatTypeKeyedByID()
+    Public Sub DataTypeString_TheOldClientName_GivesAnEmptyEntitySourceKeyedByID()
         UseSampleData()
         Dim report As New BmsReport()
-        report.DataTypeString = GetType(Entity).FullName
+        report.DataTypeString = "Client"
         Assert.Equal("Entity", report.DataTypeDisplayName)
         Assert.Same(GetType(Entity), report.SourceCollection.ObjectType)
         Assert.Equal("ID", report.SourceCollection.ObjectClassInfo.KeyProperty.Name)
