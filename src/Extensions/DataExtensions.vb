@@ -1,5 +1,3 @@
-Imports System.Reflection
-Imports System.Runtime.CompilerServices
 Imports DevExpress.Data.Filtering
 Imports DevExpress.Xpo
 Imports DevExpress.XtraGrid.Columns
@@ -21,7 +19,7 @@ Public Module DataExtensions
     ''' <summary>
     ''' Combines the criteria with op; on a criteria that is Nothing it gives op.
     ''' </summary>
-    <Extension>
+    <Runtime.CompilerServices.Extension>
     Public Function AddWith(ByVal criteria As CriteriaOperator, ByVal op As CriteriaOperator, ByVal type As GroupOperatorType) As CriteriaOperator
         Return GroupOperator.Combine(type, criteria, op)
     End Function
@@ -30,7 +28,7 @@ Public Module DataExtensions
     ''' Shows the property in the column, captioned with its last name part in words:
     ''' "ShowInMonitor" gives "Show In Monitor".
     ''' </summary>
-    <Extension>
+    <Runtime.CompilerServices.Extension>
     Public Sub Bind(ByVal column As GridColumn, ByVal prop As OperandProperty, ByVal type As BindType)
         column.FieldName = prop.PropertyName
         Dim name = prop.PropertyName.Substring(prop.PropertyName.LastIndexOf("."c) + 1)
@@ -41,10 +39,10 @@ Public Module DataExtensions
     ''' The persistent properties of the type: public, read/write, not NonPersistent, of a simple
     ''' type or a reference to a persistent object.
     ''' </summary>
-    <Extension>
+    <Runtime.CompilerServices.Extension>
     Public Function GetBindingInfo(ByVal objectType As Type) As BindingInfo
         Dim info As New BindingInfo
-        For Each p As PropertyInfo In objectType.GetProperties(BindingFlags.Public Or BindingFlags.Instance)
+        For Each p As Reflection.PropertyInfo In objectType.GetProperties(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance)
             If Not p.CanRead OrElse Not p.CanWrite OrElse p.GetIndexParameters.Length > 0 Then Continue For
             If p.IsDefined(GetType(NonPersistentAttribute), True) Then Continue For
             Dim t = p.PropertyType
