@@ -1,6 +1,5 @@
 ' Stand-in for the component library: the DevExpress.Data enums and event arguments used with the
 ' grid, written from the project's callers.
-Imports System.ComponentModel
 
 Namespace DevExpress.Data
 

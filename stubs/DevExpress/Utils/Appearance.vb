@@ -1,6 +1,5 @@
 ' Stand-in for the component library: appearance settings and the small enums of DevExpress.Utils
 ' that the project's forms set, written from those callers.
-Imports System.Drawing
 
 Namespace DevExpress.Utils
 

@@ -1,7 +1,5 @@
 ' Stand-in for the component library: the context a type editor is given for a property of a
 ' designed component, written from the project's callers.
-Imports System.ComponentModel
-Imports System.ComponentModel.Design
 
 Namespace DevExpress.Utils.Design
 

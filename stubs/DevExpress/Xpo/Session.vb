@@ -335,9 +335,5 @@ Namespace DevExpress.Xpo
         Public Function GetNestedObject(Of T)(obj As T) As T
             Return CType(CObj(MapFromParent(CType(CObj(obj), XPBaseObject))), T)
         End Function
-
-        Public Function GetNestedObject(obj As Object) As Object
-            Return MapFromParent(CType(obj, XPBaseObject))
-        End Function
     End Class
 End Namespace

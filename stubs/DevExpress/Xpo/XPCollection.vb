@@ -309,12 +309,6 @@ Namespace DevExpress.Xpo
             Return ComponentModel.TypeDescriptor.GetProperties(fObjectType)
         End Function
 
-        Default Public ReadOnly Property Item(index As Integer) As Object
-            Get
-                Return Items(index)
-            End Get
-        End Property
-
         Public Function [Object](index As Integer) As Object
             Return Items(index)
         End Function
@@ -399,10 +393,6 @@ Namespace DevExpress.Xpo
 
         Public Sub New(session As Session)
             MyBase.New(session, GetType(T))
-        End Sub
-
-        Public Sub New(session As Session, criteria As Data.Filtering.CriteriaOperator)
-            MyBase.New(session, GetType(T), criteria)
         End Sub
 
         Friend Sub New(session As Session, owner As XPBaseObject, member As Metadata.XPMemberInfo)

@@ -5,7 +5,6 @@ Namespace DevExpress.Xpo
 
     Public Enum SortDirection
         None
-        Ascending
         Descending
     End Enum
 
@@ -57,21 +56,13 @@ Namespace DevExpress.Xpo
     End Class
 
     Public Class ViewRecord
-        Private ReadOnly fView As XPView
         Private ReadOnly fNames() As String
         Private ReadOnly fValues() As Object
 
-        Friend Sub New(view As XPView, names() As String, values() As Object)
-            fView = view
+        Friend Sub New(names() As String, values() As Object)
             fNames = names
             fValues = values
         End Sub
-
-        Public ReadOnly Property View As XPView
-            Get
-                Return fView
-            End Get
-        End Property
 
         Default Public ReadOnly Property Item(index As Integer) As Object
             Get
@@ -156,12 +147,6 @@ Namespace DevExpress.Xpo
             End Get
         End Property
 
-        Default Public ReadOnly Property Item(index As Integer) As ViewRecord
-            Get
-                Return DirectCast(Items(index), ViewRecord)
-            End Get
-        End Property
-
         Friend Sub Reload()
             fRows = Nothing
             OnListChanged(ComponentModel.ListChangedType.Reset, -1)
@@ -184,7 +169,7 @@ Namespace DevExpress.Xpo
             Dim grouped = Enumerable.Range(0, props.Length).Where(Function(i) props(i).Group).ToArray
             If grouped.Length = 0 Then
                 For Each o In objects
-                    rows.Add(New ViewRecord(Me, names, evaluators.Select(Function(e) e.Evaluate(o)).ToArray))
+                    rows.Add(New ViewRecord(names, evaluators.Select(Function(e) e.Evaluate(o)).ToArray))
                 Next
             Else
                 ' Groups in order of first appearance, keyed by the grouped properties' values.
@@ -201,7 +186,7 @@ Namespace DevExpress.Xpo
                     members(index).Add(o)
                 Next
                 For Each group In members
-                    rows.Add(New ViewRecord(Me, names, evaluators.Select(Function(e) e.EvaluateGroup(group)).ToArray))
+                    rows.Add(New ViewRecord(names, evaluators.Select(Function(e) e.EvaluateGroup(group)).ToArray))
                 Next
             End If
             Dim sorted As IOrderedEnumerable(Of ViewRecord) = Nothing

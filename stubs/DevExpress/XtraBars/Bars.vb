@@ -1,8 +1,5 @@
 ' Stand-in for the component library: the bar manager, bar items and popup menus, written from the
 ' project's callers. A popup menu is shown as a Windows Forms context menu strip.
-Imports System.ComponentModel
-Imports System.Drawing
-Imports System.Windows.Forms
 
 Namespace DevExpress.XtraBars
 

@@ -1,8 +1,5 @@
 ' Stand-in for the component library: forms, containers, buttons and labels, written from the
 ' project's callers. They are the plain Windows Forms controls with the members those callers set.
-Imports System.ComponentModel
-Imports System.Drawing
-Imports System.Windows.Forms
 
 Namespace DevExpress.XtraEditors
 

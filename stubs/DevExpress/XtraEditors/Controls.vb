@@ -1,6 +1,5 @@
 ' Stand-in for the component library: editor buttons, editor enums and editor event arguments,
 ' written from the project's callers.
-Imports System.Drawing
 
 Namespace DevExpress.XtraEditors
 

@@ -1,9 +1,6 @@
 ' Stand-in for the component library: the data editors (text, memo, button, look-up, check and
 ' picture editors), written from the project's callers. Each is a plain Windows Forms control with
 ' an EditValue and the events those callers handle.
-Imports System.ComponentModel
-Imports System.Drawing
-Imports System.Windows.Forms
 Imports DevExpress.XtraEditors.Controls
 Imports DevExpress.XtraEditors.Repository
 
@@ -203,7 +200,6 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
-        Public Event ButtonPressed As ButtonPressedEventHandler
         Public Event ButtonClick As ButtonPressedEventHandler
         Public Event CustomDisplayText As CustomDisplayTextEventHandler
 
@@ -216,7 +212,6 @@ Namespace DevExpress.XtraEditors
         ''' <summary>Presses and releases the button, raising ButtonPressed and ButtonClick.</summary>
         Public Sub PerformClick(button As EditorButton)
             Dim e As New ButtonPressedEventArgs(button)
-            RaiseEvent ButtonPressed(Me, e)
             Properties.RaiseButtonPressed(Me, e)
             RaiseEvent ButtonClick(Me, e)
             Properties.RaiseButtonClick(Me, e)
@@ -283,7 +278,6 @@ Namespace DevExpress.XtraEditors
                 fPressed = b
                 Invalidate()
                 Dim args As New ButtonPressedEventArgs(b)
-                RaiseEvent ButtonPressed(Me, args)
                 Properties.RaiseButtonPressed(Me, args)
                 Return
             End If

@@ -1,6 +1,5 @@
 ' Stand-in for the component library: the editors' settings objects ("repository items"), also
 ' used by grid columns as cell editors, written from the project's callers.
-Imports System.ComponentModel
 
 Namespace DevExpress.XtraEditors.Repository
 

@@ -1,14 +1,9 @@
 ' Stand-in for the component library: the message box, written from the project's callers. It is a
 ' small modal form of its own (so it can be found in Application.OpenForms and answered).
-Imports System.Drawing
-Imports System.Windows.Forms
 
 Namespace DevExpress.XtraEditors
 
     Public NotInheritable Class XtraMessageBox
-        Private Sub New()
-        End Sub
-
         Public Shared Function Show(text As String) As DialogResult
             Return Show(text, "", MessageBoxButtons.OK, MessageBoxIcon.None)
         End Function

@@ -1,6 +1,5 @@
 ' Stand-in for the component library: grid columns and sort settings, written from the project's
 ' callers.
-Imports System.ComponentModel
 
 Namespace DevExpress.XtraGrid.Columns
 

@@ -1,8 +1,5 @@
 ' Stand-in for the component library: the grid control, written from the project's callers. It is
 ' an owner-drawn Windows Forms control that shows its DataSource through its main view.
-Imports System.ComponentModel
-Imports System.Drawing
-Imports System.Windows.Forms
 
 Namespace DevExpress.XtraGrid
 

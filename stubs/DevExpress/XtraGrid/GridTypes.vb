@@ -1,7 +1,5 @@
 ' Stand-in for the component library: the grid's option objects, enums, event arguments and layout
 ' information, written from the project's callers.
-Imports System.Drawing
-Imports System.Windows.Forms
 
 Namespace DevExpress.XtraGrid.Views.Base
 

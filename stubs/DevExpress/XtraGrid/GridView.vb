@@ -3,9 +3,6 @@
 ' entries group), shows group rows, data rows with their cells and preview text, a new-item row,
 ' keeps the focused row and the selection, opens cell editors and raises the events its callers
 ' handle. It paints itself on the grid control.
-Imports System.ComponentModel
-Imports System.Drawing
-Imports System.Windows.Forms
 Imports DevExpress.Data
 Imports DevExpress.XtraEditors
 Imports DevExpress.XtraEditors.Repository

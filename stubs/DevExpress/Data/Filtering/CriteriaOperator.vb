@@ -154,10 +154,6 @@ Namespace DevExpress.Data.Filtering
             OperatorType = type
         End Sub
 
-        Public Sub New(propertyName As String, value As Object, type As BinaryOperatorType)
-            Me.New(New OperandProperty(propertyName), New OperandValue(value), type)
-        End Sub
-
         Friend Overrides Sub Write(sb As Text.StringBuilder)
             WriteOperand(sb, LeftOperand, True)
             sb.Append(" "c).Append({"=", "<>", ">", "<", "<=", ">="}(OperatorType)).Append(" "c)

@@ -1,7 +1,6 @@
 ' Stand-in for the component library: dock panels, written from the project's callers. A panel
 ' either shows its own controls (ControlContainer), or is a container whose child panels are shown
 ' as tabs (a tab container) or fill it (a plain container).
-Imports System.Windows.Forms
 
 Namespace DevExpress.XtraBars.Docking
 

@@ -1,18 +1,10 @@
 ' Stand-in for the component library: designer helpers (adding components to a designer host) and
 ' the filter string editor, written from the project's callers. The editor is a plain dialog in
 ' which the filter text is typed (the data source's fields can be inserted from a list).
-Imports System.ComponentModel
-Imports System.ComponentModel.Design
-Imports System.Drawing
-Imports System.Drawing.Design
-Imports System.Windows.Forms
 
 Namespace DevExpress.XtraReports.Design
 
     Public NotInheritable Class DesignToolHelper
-        Private Sub New()
-        End Sub
-
         ''' <summary>Adds the component to the host's container under the name (made unique).</summary>
         Public Shared Sub AddToContainer(host As IDesignerHost, component As IComponent, name As String)
             Dim unique = name

@@ -118,17 +118,6 @@ Namespace DevExpress.XtraReports.UI
             End Set
         End Property
 
-        ''' <summary>The report (or detail report band) this element belongs to.</summary>
-        Public ReadOnly Property Report As XtraReportBase
-            Get
-                Dim c As XRControl = Me
-                While c IsNot Nothing AndAlso TypeOf c IsNot XtraReportBase
-                    c = c.Parent
-                End While
-                Return c
-            End Get
-        End Property
-
         Public Event BeforePrint As System.Drawing.Printing.PrintEventHandler
         Public Event AfterPrint As EventHandler
         Public Event PrintOnPage As PrintOnPageEventHandler

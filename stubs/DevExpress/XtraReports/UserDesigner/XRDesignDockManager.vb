@@ -1,9 +1,5 @@
 ' Stand-in for the component library: the designer's dock panels, written from the project's
 ' callers: a right-hand container holding a tab container whose first tab is the field list.
-Imports System.ComponentModel
-Imports System.ComponentModel.Design
-Imports System.Drawing
-Imports System.Windows.Forms
 Imports DevExpress.XtraBars.Docking
 Imports DevExpress.XtraReports.UI
 

@@ -1,8 +1,6 @@
 ' Stand-in for the component library: the end-user designer window, written from the project's
 ' callers: a tool strip with the New, Open, Save, Save As and Preview commands, a tab per open
 ' report and the dock area (field list) on the right.
-Imports System.ComponentModel.Design
-Imports System.Windows.Forms
 
 Namespace DevExpress.XtraReports.UserDesigner
 

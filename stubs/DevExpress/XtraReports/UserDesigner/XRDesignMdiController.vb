@@ -1,8 +1,6 @@
 ' Stand-in for the component library: the designer's controller, written from the project's callers.
 ' It keeps the open reports (one design panel each, shown as tabs of the design form), runs commands
 ' through the added handlers and then through its own handling (open, save, save as, preview, new).
-Imports System.ComponentModel
-Imports System.Windows.Forms
 Imports DevExpress.XtraReports.Extensions
 Imports DevExpress.XtraReports.UI
 

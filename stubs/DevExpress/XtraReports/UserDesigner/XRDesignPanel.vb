@@ -1,10 +1,6 @@
 ' Stand-in for the component library: a report's design surface, written from the project's callers.
 ' It shows the report's bands and controls as a tree (with the bound fields) and the components of
 ' its designer host, and answers GetService with that host.
-Imports System.ComponentModel
-Imports System.ComponentModel.Design
-Imports System.Drawing
-Imports System.Windows.Forms
 Imports DevExpress.XtraReports.UI
 
 Namespace DevExpress.XtraReports.UserDesigner
