@@ -13,6 +13,7 @@ Namespace DevExpress.Xpo
             If session IsNot Nothing AndAlso Not session.IsLoading Then session.NewObjects.Add(Me)
         End Sub
 
+        <Browsable(False)>
         Public ReadOnly Property Session As Session
             Get
                 Return fSession
