@@ -341,21 +341,10 @@ Public Class EntitySiteNote
 End Class
 
 Public Class Product
-    Inherits BaseObject
-
-    Private fTitle As String
+    Inherits TitledObject
 
     Public Sub New(ByVal session As Session)
         MyBase.New(session)
     End Sub
-
-    Public Property Title As String
-        Get
-            Return fTitle
-        End Get
-        Set(ByVal value As String)
-            SetPropertyValue("Title", fTitle, value)
-        End Set
-    End Property
 End Class
 End Namespace

@@ -310,22 +310,11 @@ Public Class Job
 End Class
 
 Public Class JobCategory
-    Inherits BaseObject
-
-    Private fTitle As String
+    Inherits TitledObject
 
     Public Sub New(ByVal session As Session)
         MyBase.New(session)
     End Sub
-
-    Public Property Title As String
-        Get
-            Return fTitle
-        End Get
-        Set(ByVal value As String)
-            SetPropertyValue("Title", fTitle, value)
-        End Set
-    End Property
 End Class
 
 Public Class ServiceContract
@@ -353,6 +342,28 @@ Public Class ServiceContract
         End Get
         Set(ByVal value As Product)
             SetPropertyValue("Product", fProduct, value)
+        End Set
+    End Property
+End Class
+
+''' <summary>
+''' A lookup that is only a title (a category, a plan, a term, a product).
+''' </summary>
+Public MustInherit Class TitledObject
+    Inherits BaseObject
+
+    Private fTitle As String
+
+    Public Sub New(ByVal session As Session)
+        MyBase.New(session)
+    End Sub
+
+    Public Property Title As String
+        Get
+            Return fTitle
+        End Get
+        Set(ByVal value As String)
+            SetPropertyValue("Title", fTitle, value)
         End Set
     End Property
 End Class

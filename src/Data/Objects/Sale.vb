@@ -136,22 +136,11 @@ Public Class Sale
 End Class
 
 Public Class SaleCategory
-    Inherits BaseObject
-
-    Private fTitle As String
+    Inherits TitledObject
 
     Public Sub New(ByVal session As Session)
         MyBase.New(session)
     End Sub
-
-    Public Property Title As String
-        Get
-            Return fTitle
-        End Get
-        Set(ByVal value As String)
-            SetPropertyValue("Title", fTitle, value)
-        End Set
-    End Property
 End Class
 
 Public Class SaleMaterial
@@ -568,63 +557,30 @@ Public Class MobileContractMaterial
 End Class
 
 Public Class MobilePlan
-    Inherits BaseObject
-
-    Private fTitle As String
+    Inherits TitledObject
 
     Public Sub New(ByVal session As Session)
         MyBase.New(session)
     End Sub
-
-    Public Property Title As String
-        Get
-            Return fTitle
-        End Get
-        Set(ByVal value As String)
-            SetPropertyValue("Title", fTitle, value)
-        End Set
-    End Property
 End Class
 
 ''' <summary>
 ''' A contract term (of a plan or of a repayment option).
 ''' </summary>
 Public Class MobileTerm
-    Inherits BaseObject
-
-    Private fTitle As String
+    Inherits TitledObject
 
     Public Sub New(ByVal session As Session)
         MyBase.New(session)
     End Sub
-
-    Public Property Title As String
-        Get
-            Return fTitle
-        End Get
-        Set(ByVal value As String)
-            SetPropertyValue("Title", fTitle, value)
-        End Set
-    End Property
 End Class
 
 Public Class MobileCallSpend
-    Inherits BaseObject
-
-    Private fTitle As String
+    Inherits TitledObject
 
     Public Sub New(ByVal session As Session)
         MyBase.New(session)
     End Sub
-
-    Public Property Title As String
-        Get
-            Return fTitle
-        End Get
-        Set(ByVal value As String)
-            SetPropertyValue("Title", fTitle, value)
-        End Set
-    End Property
 End Class
 
 ''' <summary>
