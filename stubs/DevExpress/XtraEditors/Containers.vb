@@ -37,6 +37,8 @@ Namespace DevExpress.XtraEditors
         Implements ISupportInitialize
 
         Private fBorderStyle As DevExpress.XtraEditors.Controls.BorderStyles
+        Private fHidden As Boolean
+        Private fParentSizeWhenHidden As Size
 
         Public Sub New()
             SetStyle(ControlStyles.ResizeRedraw, True)
@@ -67,6 +69,23 @@ Namespace DevExpress.XtraEditors
             If fBorderStyle <> DevExpress.XtraEditors.Controls.BorderStyles.NoBorder Then
                 ControlPaint.DrawBorder(e.Graphics, ClientRectangle, SystemColors.ControlDark, ButtonBorderStyle.Solid)
             End If
+        End Sub
+
+        ''' <summary>Mono leaves a hidden panel where it was while its parent is resized, and then
+        ''' measures its anchors from there; when it shows again it moves with the parent's change
+        ''' in size as its anchors ask.</summary>
+        Protected Overrides Sub SetVisibleCore(value As Boolean)
+            Dim parentSize = If(Parent Is Nothing, Size.Empty, Parent.ClientSize)
+            If Not value AndAlso Not fHidden Then fParentSizeWhenHidden = parentSize
+            Dim showing = value AndAlso fHidden AndAlso Parent IsNot Nothing
+            fHidden = Not value
+            MyBase.SetVisibleCore(value)
+            If Not showing OrElse Dock <> DockStyle.None Then Return
+            Dim b = Bounds
+            Dim dw = parentSize.Width - fParentSizeWhenHidden.Width, dh = parentSize.Height - fParentSizeWhenHidden.Height
+            If (Anchor And AnchorStyles.Right) <> 0 Then If (Anchor And AnchorStyles.Left) <> 0 Then b.Width += dw Else b.X += dw
+            If (Anchor And AnchorStyles.Bottom) <> 0 Then If (Anchor And AnchorStyles.Top) <> 0 Then b.Height += dh Else b.Y += dh
+            Bounds = b
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

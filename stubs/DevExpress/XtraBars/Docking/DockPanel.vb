@@ -23,6 +23,9 @@ Namespace DevExpress.XtraBars.Docking
         Friend Sub New(tabbed As Boolean)
             If tabbed Then
                 fTabs = New TabControl With {.Dock = DockStyle.Fill}
+                ' Mono's tab control sizes its pages only once it has a window; until then they keep
+                ' a default size that the panels' anchored controls would lay out against.
+                AddHandler fTabs.Layout, Sub() If Not fTabs.IsHandleCreated Then For Each page As TabPage In fTabs.TabPages : page.Bounds = fTabs.DisplayRectangle : Next
                 Controls.Add(fTabs)
             End If
         End Sub
