@@ -697,6 +697,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Friend Sub LayoutChanged()
             If GridControl Is Nothing Then Return
             UpdateScrollBar()
+            ' An open editor stays over its cell as the columns move.
+            If fEditor IsNot Nothing Then fEditor.Bounds = CellBounds(fRows.IndexOf(fEditorRow), fEditorColumn)
             Invalidate()
         End Sub
 
