@@ -73,7 +73,7 @@ Namespace DevExpress.XtraEditors
 
         ''' <summary>Mono leaves a hidden panel where it was while its parent is resized, and then
         ''' measures its anchors from there; when it shows again it moves with the parent's change
-        ''' in size as its anchors ask.</summary>
+        ''' in width as its left and right anchors ask.</summary>
         Protected Overrides Sub SetVisibleCore(value As Boolean)
             Dim parentSize = If(Parent Is Nothing, Size.Empty, Parent.ClientSize)
             If Not value AndAlso Not fHidden Then fParentSizeWhenHidden = parentSize
@@ -82,9 +82,8 @@ Namespace DevExpress.XtraEditors
             MyBase.SetVisibleCore(value)
             If Not showing OrElse Dock <> DockStyle.None Then Return
             Dim b = Bounds
-            Dim dw = parentSize.Width - fParentSizeWhenHidden.Width, dh = parentSize.Height - fParentSizeWhenHidden.Height
+            Dim dw = parentSize.Width - fParentSizeWhenHidden.Width
             If (Anchor And AnchorStyles.Right) <> 0 Then If (Anchor And AnchorStyles.Left) <> 0 Then b.Width += dw Else b.X += dw
-            If (Anchor And AnchorStyles.Bottom) <> 0 Then If (Anchor And AnchorStyles.Top) <> 0 Then b.Height += dh Else b.Y += dh
             Bounds = b
         End Sub
 
