@@ -23,7 +23,13 @@ Public Class BmsReportStorageExtension
     Private Function FindItem(ReportGuid As Guid) As ReportInfo
         ' Each lookup opens a new session from the current client.
         Dim Mgr As ExpandSession = CType(CommunicationModule.CurrentBmsClient, ISessionCreator).CreateSession
-        Return Mgr.FindObject(Of ReportInfo)(ReportInfo.Fields.GUID = New OperandValue(ReportGuid))
+        Dim Item As ReportInfo = Nothing
+        Try
+            Item = Mgr.FindObject(Of ReportInfo)(ReportInfo.Fields.GUID = New OperandValue(ReportGuid))
+        Finally
+            If Item Is Nothing Then Mgr.Dispose()
+        End Try
+        Return Item
 
     End Function
 
@@ -40,7 +46,11 @@ Public Class BmsReportStorageExtension
             If Guid.TryParse(Uid, rptGuid) Then
                 Dim report As ReportInfo = FindItem(rptGuid)
                 If Not report Is Nothing Then
-                    Return report.Layout
+                    Try
+                        Return report.Layout
+                    Finally
+                        report.Session.Dispose()
+                    End Try
                 End If
             End If
         End If
