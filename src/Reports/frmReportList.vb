@@ -19,7 +19,7 @@ Public Class frmReportList
     Public SelectedReport As ReportInfo
     ''' <summary>
     ''' Parsed criteria are kept per report GUID for the life of the form, including across
-    ''' refreshes.
+    ''' refreshes; an entry is dropped when an import overwrites its report.
     ''' </summary>
     Private CriteriaCache As New Dictionary(Of Guid, ReportCriteriaCollection)
     Private Sub btnOK_Click(sender As Object, e As EventArgs) Handles btnOK.Click
@@ -195,7 +195,7 @@ Public Class frmReportList
             OpenFile.Filter = "BMS Report|*.bmsreport"
             If OpenFile.ShowDialog = DialogResult.OK Then
                 Dim NewReport As New BmsReport()
-                Using FileStream As New IO.FileStream(OpenFile.FileName, IO.FileMode.Open)
+                Using FileStream As New IO.FileStream(OpenFile.FileName, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
                     NewReport.LoadLayout(FileStream)
                 End Using
                 'Check if exists in database
@@ -207,9 +207,10 @@ Public Class frmReportList
                         ' A new ID makes the import save as a separate report; Yes keeps the ID so
                         ' the stored report is overwritten.
                         Case DialogResult.No : NewReport.ReportId = Guid.NewGuid()
-                        Case DialogResult.Yes
+                        Case DialogResult.Yes : CriteriaCache.Remove(ReportInfo.GUID)
                         ' Closing the prompt cancels the import without saving anything.
                         Case Else
+                            Sess.Dispose()
                             Return
                     End Select
                 End If
