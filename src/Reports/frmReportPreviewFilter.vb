@@ -95,7 +95,7 @@ Public Class frmReportPreviewFilter
             XtraMessageBox.Show("Please enter an ID before proceeding")
         ElseIf chkMain.Checked And luMain.EditValue Is Nothing Then
             XtraMessageBox.Show("Please select a Main Window criteria before proceeding")
-        ElseIf Not chkMain.Checked And pnlMain.Visible And (Not chkDetail.Checked And pnlDetail.Visible) And (Not chkMonitor.Checked And pnlMonitor.Visible) Then
+        ElseIf Not chkMain.Checked And Not chkDetail.Checked And Not chkMonitor.Checked And (pnlMain.Visible Or pnlDetail.Visible Or pnlMonitor.Visible) Then
             XtraMessageBox.Show("Please select an option before proceeding")
         Else
             ' btnOK has no DialogResult of its own, so the dialog closes only after these checks
