@@ -104,6 +104,13 @@ Namespace DevExpress.XtraBars
 
         Private fStrip As ContextMenuStrip
 
+        Public Sub New()
+        End Sub
+
+        Public Sub New(container As IContainer)
+            container.Add(Me)
+        End Sub
+
         Public Property Manager As BarManager
         Public Property Name As String = ""
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection
