@@ -63,6 +63,9 @@ Public Class ucReportInfo
         Set(value As BmsReport)
             Dim aOld = fReport
             fReport = value
+            If Not aOld Is Nothing Then
+                RemoveHandler aOld.PropertyChanged, AddressOf Report_PropertyChanged
+            End If
             If Not Report Is Nothing Then
 
                 Me.Enabled = True
@@ -433,7 +436,7 @@ Public Class ucReportInfo
     ''' the report is loading, or by any object other than the current report, are ignored.
     ''' </summary>
     Private Sub Report_PropertyChanged(obj As Object, arg As PropertyChangedEventArgs)
-        If Not Report.IsLoading Then
+        If Not Report Is Nothing AndAlso Not Report.IsLoading Then
             If Not Designer Is Nothing Then
                 If Not Designer.ActiveDesignPanel Is Nothing Then
                     If Not Report Is Nothing Then
