@@ -430,7 +430,7 @@ Partial Class rptBillingJob
         'TaxAmount
         '
         Me.TaxAmount.DataSource = Me.xpcDesign
-        Me.TaxAmount.Expression = "[TotalSellPrice] * [TaxRate]-[TotalSellPrice] "
+        Me.TaxAmount.Expression = "[TotalSellPrice] * [TaxRate]"
         Me.TaxAmount.Name = "TaxAmount"
         '
         'TotalSellPriceInc

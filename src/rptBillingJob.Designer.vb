@@ -404,7 +404,7 @@ Partial Class rptBillingJob
         Me.JobFooter.HeightF = 233.0!
         Me.JobFooter.Name = "JobFooter"
         Me.JobFooter.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
-        Me.JobFooter.PageBreak = DevExpress.XtraReports.UI.PageBreak.BeforeBandExceptFirstEntry
+        Me.JobFooter.PageBreak = DevExpress.XtraReports.UI.PageBreak.AfterBandExceptLastEntry
         Me.JobFooter.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
         '
         'XrLabel26
@@ -422,7 +422,7 @@ Partial Class rptBillingJob
         '
         'lblInvoiceGST
         '
-        Me.lblInvoiceGST.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "TaxRate", "{0:c2}")})
+        Me.lblInvoiceGST.DataBindings.AddRange(New DevExpress.XtraReports.UI.XRBinding() {New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "TaxAmount", "{0:c2}")})
         Me.lblInvoiceGST.Dpi = 254.0!
         Me.lblInvoiceGST.Font = New System.Drawing.Font("Tahoma", 10.0!, System.Drawing.FontStyle.Bold)
         Me.lblInvoiceGST.LocationFloat = New DevExpress.Utils.PointFloat(1609.687!, 112.6459!)

@@ -4,6 +4,7 @@ Namespace DevExpress.XtraReports.UI
     Public Enum PageBreak
         None
         BeforeBandExceptFirstEntry
+        AfterBandExceptLastEntry
     End Enum
 
     Public Enum XRColumnSortOrder

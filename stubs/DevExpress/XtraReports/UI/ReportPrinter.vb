@@ -9,6 +9,7 @@ Namespace DevExpress.XtraReports.UI
         Private fPage As XtraPrinting.Page
         Private fLine As Integer
         Private fUsed As Single
+        Private fBreakPending As Boolean
         Private fAvailable As Single
         Private fTopMargin, fPageHeader, fPageFooter, fBottomMargin As Band
 
@@ -194,6 +195,8 @@ Namespace DevExpress.XtraReports.UI
                     container.CurrentRow = rows(i - 1)
                     For level = levels.Count - 1 To changed Step -1
                         PrintBand(levelFooters(level), True)
+                        ' Footers printed here are not the last entry of their group level.
+                        If levelFooters(level)?.PageBreak = PageBreak.AfterBandExceptLastEntry Then fBreakPending = True
                     Next
                 End If
                 container.CurrentRow = row
@@ -234,7 +237,8 @@ Namespace DevExpress.XtraReports.UI
             If paged Then
                 Dim height = BandHeight(band)
                 Dim breakBefore = band.PageBreak = PageBreak.BeforeBandExceptFirstEntry AndAlso Not fEntered.Add(band)
-                If fUsed > 0 AndAlso (breakBefore OrElse fUsed + height > fAvailable) Then NewPage()
+                If fUsed > 0 AndAlso (breakBefore OrElse fBreakPending OrElse fUsed + height > fAvailable) Then NewPage()
+                fBreakPending = False
                 fUsed += height
             End If
             fLine += 1
