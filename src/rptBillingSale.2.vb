@@ -148,13 +148,12 @@ Partial Public Class rptBillingSale
             Return
         End If
         ' Spaces are removed before the numeric check and the conversion.
-        If IsNumeric(mobileContract.MobileNumber.Replace(" ", "")) Then
-            ' CInt drops the leading zero and the format groups the digits in threes from the
+        If IsNumeric(mobileContract.MobileNumber.Replace(" ", "")) AndAlso mobileContract.MobileNumber.Replace(" ", "").Length <= 10 Then
+            ' CLng drops the leading zero and the format groups the digits in threes from the
             ' right, so "0"+ restores it. For example, "0412 345 678" becomes 412345678, then "412
-            ' 345 678", then "0412 345 678". A five-digit number gives "012 345". IsNumeric passes
-            ' values CInt cannot hold, such as ten or more digits, and those throw
-            ' OverflowException.
-            cell.Text = "0" & String.Format("{0:### ### ###}", CInt(mobileContract.MobileNumber.Replace(" ", "")))
+            ' 345 678", then "0412 345 678". A five-digit number gives "012 345". Longer numbers,
+            ' such as one with a country code, are shown as stored.
+            cell.Text = "0" & String.Format("{0:### ### ###}", CLng(mobileContract.MobileNumber.Replace(" ", "")))
             Return
         End If
         ' Text that is not numeric is shown exactly as stored.
