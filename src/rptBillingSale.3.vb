@@ -11,12 +11,11 @@ Partial Public Class rptBillingSale
         ' number, the cell keeps its bound text.
         Dim Record As MobileContract = MobileContracts.GetCurrentRow()
         If Not Record Is Nothing AndAlso Not String.IsNullOrEmpty(Record.MobileNumber) Then
-            If IsNumeric(Record.MobileNumber.Replace(" ", "")) = True Then
-                ' CInt drops the leading zero, so it is put back: "0412 345 678" becomes
-                ' 412345678, formats as "412 345 678", and shows as "0412 345 678". Digit strings
-                ' above Int32 range make CInt throw. Numbers that are not numeric keep their bound
-                ' text.
-                ContractCellPlanMobileNumber.Text = "0" & String.Format("{0:### ### ###}", CInt(Record.MobileNumber.Replace(" ", "")))
+            If IsNumeric(Record.MobileNumber.Replace(" ", "")) = True AndAlso Record.MobileNumber.Replace(" ", "").Length <= 10 Then
+                ' CLng drops the leading zero, so it is put back: "0412 345 678" becomes
+                ' 412345678, formats as "412 345 678", and shows as "0412 345 678". Numbers that
+                ' are not numeric, or longer than ten digits, keep their bound text.
+                ContractCellPlanMobileNumber.Text = "0" & String.Format("{0:### ### ###}", CLng(Record.MobileNumber.Replace(" ", "")))
             End If
         End If
 
