@@ -11,6 +11,7 @@ Partial Public Class rptBillingSale
         Dim XrSummary2 As DevExpress.XtraReports.UI.XRSummary = New DevExpress.XtraReports.UI.XRSummary()
         Dim XrSummary3 As DevExpress.XtraReports.UI.XRSummary = New DevExpress.XtraReports.UI.XRSummary()
         Dim XrSummary4 As DevExpress.XtraReports.UI.XRSummary = New DevExpress.XtraReports.UI.XRSummary()
+        Dim XrSummary6 As DevExpress.XtraReports.UI.XRSummary = New DevExpress.XtraReports.UI.XRSummary()
         '
         'Detail8
         '
@@ -243,6 +244,8 @@ Partial Public Class rptBillingSale
         Me.XrTableCell75.StylePriority.UseBorders = False
         Me.XrTableCell75.StylePriority.UseFont = False
         Me.XrTableCell75.StylePriority.UseTextAlignment = False
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Group
+        Me.XrTableCell75.Summary = XrSummary6
         Me.XrTableCell75.Text = "XrTableCell75"
         Me.XrTableCell75.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         Me.XrTableCell75.Weight = 0.04026616437681808R
