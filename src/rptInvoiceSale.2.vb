@@ -13,11 +13,11 @@ Partial Public Class rptInvoiceSale
     Private Sub ContractCellPlanMobileNumber_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles ContractCellPlanMobileNumber.BeforePrint
         ' This is the contract row the detail band is printing. A null row skips the formatting.
         Dim ContractItem As Data.Objects.MobileContract = CType(Me.MobileContracts.GetCurrentRow, MobileContract)
-        If ContractItem IsNot Nothing AndAlso ContractItem.MobileNumber <> "" AndAlso IsNumeric(ContractItem.MobileNumber.Replace(" ", "")) Then
+        If ContractItem IsNot Nothing AndAlso ContractItem.MobileNumber <> "" AndAlso IsNumeric(ContractItem.MobileNumber.Replace(" ", "")) AndAlso ContractItem.MobileNumber.Replace(" ", "").Length <= 10 Then
             ' Spaces are stripped and the number is reformatted. Converting to an integer drops
             ' the leading zero, so "0" is added back: "0412 345 678" becomes 412345678, then "0412
-            ' 345 678". Values above 2,147,483,647 make CInt throw.
-            Me.ContractCellPlanMobileNumber.Text = "0" & String.Format("{0:### ### ###}", CInt(ContractItem.MobileNumber.Replace(" ", "")))
+            ' 345 678". Numbers longer than ten characters keep their existing text.
+            Me.ContractCellPlanMobileNumber.Text = "0" & String.Format("{0:### ### ###}", CLng(ContractItem.MobileNumber.Replace(" ", "")))
         End If
     End Sub
 
