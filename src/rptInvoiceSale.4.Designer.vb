@@ -11,6 +11,7 @@ Partial Class rptInvoiceSale
         Dim xrSummary3 As DevExpress.XtraReports.UI.XRSummary = New DevExpress.XtraReports.UI.XRSummary()
         Dim xrSummary4 As DevExpress.XtraReports.UI.XRSummary = New DevExpress.XtraReports.UI.XRSummary()
         Dim xrSummary5 As DevExpress.XtraReports.UI.XRSummary = New DevExpress.XtraReports.UI.XRSummary()
+        Dim xrSummary6 As DevExpress.XtraReports.UI.XRSummary = New DevExpress.XtraReports.UI.XRSummary()
         '
         'Detail8
         '
@@ -243,6 +244,8 @@ Partial Class rptInvoiceSale
         Me.XrTableCell75.StylePriority.UseBorders = False
         Me.XrTableCell75.StylePriority.UseFont = False
         Me.XrTableCell75.StylePriority.UseTextAlignment = False
+        xrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
+        Me.XrTableCell75.Summary = xrSummary6
         Me.XrTableCell75.Text = "XrTableCell75"
         Me.XrTableCell75.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         Me.XrTableCell75.Weight = 0.04026616437681808R
