@@ -135,11 +135,11 @@ Partial Public Class rptInvoiceSale
             A.Text = "<no number>"
             Return
         End If
-        If IsNumeric(MC.MobileNumber.Replace(" ", "")) Then
-            ' CInt drops the leading zero, so it is added back. For example, "0412 345 678"
+        If IsNumeric(MC.MobileNumber.Replace(" ", "")) AndAlso MC.MobileNumber.Replace(" ", "").Length <= 10 Then
+            ' CLng drops the leading zero, so it is added back. For example, "0412 345 678"
             ' becomes 412345678, which is formatted as "412 345 678" and printed as "0412 345
-            ' 678".
-            A.Text = "0" + String.Format("{0:### ### ###}", CInt(MC.MobileNumber.Replace(" ", "")))
+            ' 678". Longer numbers are printed as stored.
+            A.Text = "0" + String.Format("{0:### ### ###}", CLng(MC.MobileNumber.Replace(" ", "")))
         Else
             A.Text = MC.MobileNumber
         End If
