@@ -33,6 +33,10 @@ Public Class rptSaleLadderDealer
     End Set
   End Property
   Private _showUnitReport As Boolean = True
+  Private Sub rptSaleLadderDealer_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles MyBase.BeforePrint
+    SalePriceRankCount = 1
+    SaleCountRankCount = 1
+  End Sub
   Public Sub New(ByVal UOW As UnitOfWork, criteria As CriteriaOperator)
     Me.InitializeComponent()
     ' Add any initialization after the InitializeComponent() call.
