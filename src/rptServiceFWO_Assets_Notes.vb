@@ -115,6 +115,7 @@ Public Class rptServiceFWO_Assets_Notes
     ''' PrintOnEmptyDataSource.
     ''' </summary>
     Private Sub rptServiceFWO_Assets_Notes_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
+        CType(dataJob, System.Collections.IList).Clear()
         If Not Me.MasterReport Is Nothing Then
             If TypeOf Me.MasterReport.GetCurrentRow Is Data.Objects.Job Then
                 Dim curJob As Data.Objects.Job = CType(Me.MasterReport.GetCurrentRow(), Data.Objects.Job)
