@@ -22,6 +22,7 @@ Public Class rptServiceFWO_WorkRequested
     ''' row it stays empty and no work items print.
     ''' </summary>
     Private Sub rptServiceFWO_WorkRequested_BeforePrint(sender As Object, e As PrintEventArgs) Handles Me.BeforePrint
+        CType(Me.dataJob, System.Collections.IList).Clear()
         If Me.MasterReport IsNot Nothing AndAlso TypeOf Me.MasterReport.GetCurrentRow() Is Data.Objects.Job Then
             Dim aJob As Data.Objects.Job = CType(MasterReport.GetCurrentRow(), Data.Objects.Job)
             Me.dataJob.Session = CType(aJob.Session, DevExpress.Xpo.Session)
