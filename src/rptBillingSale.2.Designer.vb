@@ -203,7 +203,7 @@ Partial Public Class rptBillingSale
         Me.SaleFooter.HeightF = 220.0!
         Me.SaleFooter.Name = "SaleFooter"
         Me.SaleFooter.Padding = New DevExpress.XtraPrinting.PaddingInfo(0, 0, 0, 0, 254.0!)
-        Me.SaleFooter.PageBreak = DevExpress.XtraReports.UI.PageBreak.BeforeBandExceptFirstEntry
+        Me.SaleFooter.PageBreak = DevExpress.XtraReports.UI.PageBreak.AfterBandExceptLastEntry
         Me.SaleFooter.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
         '
         'TelstraGP
