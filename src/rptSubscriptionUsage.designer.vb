@@ -298,7 +298,7 @@ Partial Class rptSubscriptionUsage
         Me.GroupFooter2.HeightF = 32.0!
         Me.GroupFooter2.Level = 1
         Me.GroupFooter2.Name = "GroupFooter2"
-        Me.GroupFooter2.PageBreak = DevExpress.XtraReports.UI.PageBreak.BeforeBandExceptFirstEntry
+        Me.GroupFooter2.PageBreak = DevExpress.XtraReports.UI.PageBreak.AfterBandExceptLastEntry
         '
         'rptSubscriptionUsage
         '
