@@ -26,11 +26,33 @@ Public Class BuiltInReportsTests
     End Sub
 
     <Fact>
+    Public Sub BillingJob_StartsEachJobOnANewPage_WithItsTotals()
+        Dim report As New rptBillingJob(Session(), Nothing)
+        report.CreateDocument()
+        Dim pages = report.Pages.Select(Function(p) p.Text).ToList()
+        Dim secondJob = pages.FindIndex(Function(p) p.Contains("Bill To:" & vbTab & "2"))
+
+        Assert.True(secondJob > pages.FindIndex(Function(p) p.Contains("Total Amount Inc GST:")))
+        Assert.Equal(secondJob, pages.FindLastIndex(Function(p) p.Contains("Total Amount Inc GST:")))
+    End Sub
+
+    <Fact>
     Public Sub BillingSale_FormatsMobileNumbers_AndMarksAMissingOne()
-        Dim text = Printed(New rptBillingSale(Session().GetObjectByKey(Of Sale)(1)))
+        Dim sale = Session().GetObjectByKey(Of Sale)(1)
+        Dim text = Printed(New rptBillingSale(sale))
 
         Assert.Contains("0412 345 678", text)
         Assert.Contains("<no number>", text)
+
+        ' A number with a country code is too long to format: both sale reports print it as stored.
+        For Each contract In sale.MobileContracts
+            contract.MobileNumber = "61 412 345 678"
+        Next
+        For Each report As XtraReport In {New rptBillingSale(sale), New rptInvoiceSale(sale)}
+            text = Printed(report)
+            Assert.Contains("61 412 345 678", text)
+            Assert.DoesNotContain("061 412", text)
+        Next
     End Sub
 
     <Fact>
@@ -67,11 +89,14 @@ Public Class BuiltInReportsTests
 
     <Fact>
     Public Sub SaleLadderDealer_CutsBothLaddersAtTopN()
-        Dim text = Printed(New rptSaleLadderDealer(Session(), Nothing) With {.TopN = 1})
+        Dim report As New rptSaleLadderDealer(Session(), Nothing) With {.TopN = 1}
 
-        Assert.Contains("Westgate Mobile" & vbTab & "1", text) ' most units
-        Assert.Contains("Northside Comms" & vbTab & "1", text) ' most revenue
-        Assert.DoesNotContain("Harbour Phones", text)
+        ' A second document of the same report ranks from 1 again.
+        For Each printedText In {Printed(report), Printed(report)}
+            Assert.Contains("Westgate Mobile" & vbTab & "1", printedText) ' most units
+            Assert.Contains("Northside Comms" & vbTab & "1", printedText) ' most revenue
+            Assert.DoesNotContain("Harbour Phones", printedText)
+        Next
     End Sub
 
     <Fact>

@@ -316,6 +316,23 @@ Public Class DesignerTests
                           "Please select a Main Window criteria before proceeding"}, messages)
             Assert.Equal(DialogResult.None, filter.DialogResult)
         End Using
+
+        ' With two options shown one must still be chosen; a draft report shows none and needs none.
+        report.ShowInMonitor = False
+        Using filter As New Expand.Reports.frmReportPreviewFilter(fDesigner.DesignMdiController)
+            filter.Show()
+            Dim messages As New List(Of String)
+            WhenMessage(DialogResult.OK, messages)
+            Click(filter, "btnOK")
+            Assert.Equal({"Please select an option before proceeding"}, messages)
+        End Using
+        report.ShowInDetail = False
+        report.ShowInMain = False
+        Using filter As New Expand.Reports.frmReportPreviewFilter(fDesigner.DesignMdiController)
+            filter.Show()
+            Click(filter, "btnOK")
+            Assert.Equal(DialogResult.OK, filter.DialogResult)
+        End Using
     End Sub
 
     <Fact>
