@@ -100,22 +100,22 @@ Partial Public Class rptInvoiceSale
         ' PerformLayout.
         ContractTable.SuspendLayout()
         ' Assumes the current row is a MobileContract and that its Category is set.
-        Dim A = TryCast(MobileContracts.GetCurrentRow(), MobileContract)
+        Dim mobileContract = TryCast(MobileContracts.GetCurrentRow(), MobileContract)
         ' A missing part prints as an empty slot between the spaces, so the remaining titles stay
         ' in order.
-        ContractCellPlanTitle.Text = String.Format("{0} {1} {2}", If(A.PlanCallSpend IsNot Nothing, A.PlanCallSpend.Title, ""), If(A.Plan IsNot Nothing, A.Plan.Title, ""), If(A.PlanTerm IsNot Nothing, A.PlanTerm.Title, ""))
-        ContractCellMRO.Text = String.Format("{0} {1} Mobile Repayment Option", If(A.MRORate IsNot Nothing, A.MRORate.Title, ""), If(A.MROTerm IsNot Nothing, A.MROTerm.Title, ""))
+        ContractCellPlanTitle.Text = String.Format("{0} {1} {2}", If(mobileContract.PlanCallSpend IsNot Nothing, mobileContract.PlanCallSpend.Title, ""), If(mobileContract.Plan IsNot Nothing, mobileContract.Plan.Title, ""), If(mobileContract.PlanTerm IsNot Nothing, mobileContract.PlanTerm.Title, ""))
+        ContractCellMRO.Text = String.Format("{0} {1} Mobile Repayment Option", If(mobileContract.MRORate IsNot Nothing, mobileContract.MRORate.Title, ""), If(mobileContract.MROTerm IsNot Nothing, mobileContract.MROTerm.Title, ""))
         ' The text is always built, but the row shows only when both rate and term exist.
-        MRORow.Visible = ((A.MROTerm IsNot Nothing) And (A.MRORate IsNot Nothing))
-        PhoneRow1.Visible = A.StockItem IsNot Nothing
+        MRORow.Visible = ((mobileContract.MROTerm IsNot Nothing) And (mobileContract.MRORate IsNot Nothing))
+        PhoneRow1.Visible = mobileContract.StockItem IsNot Nothing
         ' With a SIM the bound values are kept. Without one, only the text is cleared and the row
         ' stays.
-        If A.SimCard Is Nothing Then
+        If mobileContract.SimCard Is Nothing Then
             ContractCellSimCard.Text = ""
             ContractCellSimCardTitle.Text = ""
         End If
-        PlanRow.Visible = A.Category.IsPlanAvailable
-        If A.Category.IsPhonePlan Then
+        PlanRow.Visible = mobileContract.Category.IsPlanAvailable
+        If mobileContract.Category.IsPhonePlan Then
             ContractCellPhoneSalePrice.Visible = False
         Else
             ContractCellPhoneSalePrice.Visible = True
@@ -124,24 +124,24 @@ Partial Public Class rptInvoiceSale
     End Sub
 
     Private Sub ContractCellPhoneMobileNumber_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles ContractCellPhoneMobileNumber.BeforePrint
-        Dim A As DevExpress.XtraReports.UI.XRTableCell = sender
+        Dim cell As DevExpress.XtraReports.UI.XRTableCell = sender
         ' When both the plan row and the phone row are shown, this cell prints blank.
         If PlanRow.Visible And PhoneRow1.Visible Then
-            A.Text = ""
+            cell.Text = ""
             Return
         End If
-        Dim MC As MobileContract = MobileContracts.GetCurrentRow()
-        If String.IsNullOrEmpty(MC.MobileNumber) Then
-            A.Text = "<no number>"
+        Dim mobileContract As MobileContract = MobileContracts.GetCurrentRow()
+        If String.IsNullOrEmpty(mobileContract.MobileNumber) Then
+            cell.Text = "<no number>"
             Return
         End If
-        If IsNumeric(MC.MobileNumber.Replace(" ", "")) AndAlso MC.MobileNumber.Replace(" ", "").Length <= 10 Then
+        If IsNumeric(mobileContract.MobileNumber.Replace(" ", "")) AndAlso mobileContract.MobileNumber.Replace(" ", "").Length <= 10 Then
             ' CLng drops the leading zero, so it is added back. For example, "0412 345 678"
             ' becomes 412345678, which is formatted as "412 345 678" and printed as "0412 345
             ' 678". Longer numbers are printed as stored.
-            A.Text = "0" + String.Format("{0:### ### ###}", CLng(MC.MobileNumber.Replace(" ", "")))
+            cell.Text = "0" + String.Format("{0:### ### ###}", CLng(mobileContract.MobileNumber.Replace(" ", "")))
         Else
-            A.Text = MC.MobileNumber
+            cell.Text = mobileContract.MobileNumber
         End If
     End Sub
 End Class
