@@ -25,7 +25,7 @@ Public Class rptServiceFWO_WorkRequested
         CType(Me.dataJob, System.Collections.IList).Clear()
         If Me.MasterReport IsNot Nothing AndAlso TypeOf Me.MasterReport.GetCurrentRow() Is Data.Objects.Job Then
             Dim aJob As Data.Objects.Job = CType(MasterReport.GetCurrentRow(), Data.Objects.Job)
-            Me.dataJob.Session = CType(aJob.Session, DevExpress.Xpo.Session)
+            Me.dataJob.Session = aJob.Session
             Me.dataJob.Add(aJob)
         End If
     End Sub

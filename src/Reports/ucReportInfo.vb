@@ -142,7 +142,7 @@ Public Class ucReportInfo
                         ' DataTypeString was changed on the report directly, so the box rereads
                         ' its bound value to show the new type.
                         txtDataType.DataBindings(0).ReadValue()
-                        DesignToolHelper.AddToContainer(CType(designerHost, IDesignerHost), Report.SourceCollection,
+                        DesignToolHelper.AddToContainer(designerHost, Report.SourceCollection,
                             Report.DataTypeDisplayName)
                         Designer.UpdateFieldList()
                     End If
