@@ -92,13 +92,11 @@ Partial Public Class rptBillingSale
     End Sub
 
 
-    Private Sub rptBilling_AfterPrint(sender As System.Object, e As System.EventArgs) Handles Me.AfterPrint
+    Private Sub rptBillingSale_AfterPrint(sender As System.Object, e As System.EventArgs) Handles Me.AfterPrint
 
     End Sub
 
-    Private Sub XrTableCell10_BeforePrint1(sender As System.Object, e As System.Drawing.Printing.PrintEventArgs) Handles XrTableCell10.BeforePrint
-
-        Dim Data As Sale = GetCurrentRow()
+    Private Sub XrTableCell10_BeforePrint(sender As System.Object, e As System.Drawing.Printing.PrintEventArgs) Handles XrTableCell10.BeforePrint
 
     End Sub
 

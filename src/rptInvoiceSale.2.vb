@@ -81,12 +81,11 @@ Partial Public Class rptInvoiceSale
     Private Sub ReportContract_DataSourceRowChanged(sender As Object, e As DevExpress.XtraReports.UI.DataSourceRowEventArgs)
 
     End Sub
-    Private Sub rptBilling_AfterPrint(sender As Object, e As System.EventArgs) Handles Me.AfterPrint
+    Private Sub rptInvoiceSale_AfterPrint(sender As Object, e As System.EventArgs) Handles Me.AfterPrint
 
     End Sub
 
-    Private Sub XrTableCell10_BeforePrint1(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles XrTableCell10.BeforePrint
-        Dim report = CType(GetCurrentRow(), Data.Objects.Sale)
+    Private Sub XrTableCell10_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles XrTableCell10.BeforePrint
 
     End Sub
 End Class

@@ -61,7 +61,7 @@ Public Class rptSaleLadderDealer
   ''' <summary>
   ''' Handles the revenue ladder rows, which are ranked by descending TotalSalePrice.
   ''' </summary>
-  Private Sub Detail_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles SalePriceRankDetail.BeforePrint
+  Private Sub SalePriceRankDetail_BeforePrint(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles SalePriceRankDetail.BeforePrint
     If SalePriceRankCount > TopN Then
       e.Cancel = True
       Exit Sub

@@ -82,7 +82,7 @@ Partial Public Class rptServiceFWO
 
     End Sub
 
-    Private Sub OfficeLabel_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles CellDealer.BeforePrint
+    Private Sub CellDealer_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles CellDealer.BeforePrint
 
     End Sub
 
