@@ -104,9 +104,6 @@ Namespace DevExpress.XtraBars
 
         Private fStrip As ContextMenuStrip
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(container As IContainer)
             container.Add(Me)
         End Sub
