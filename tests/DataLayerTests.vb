@@ -29,6 +29,13 @@ Public Class DataLayerTests
         criterias.LoadXML(info.Criteria)
         Assert.Equal("[Client.ID] = 1", criterias.Single().Criteria)
         Assert.Equal(report.GetBuffer(), storage.GetData(report.ReportId.ToString()))
+
+        report.Roles.Clear() ' Manager is taken off and Sales given instead
+        report.Roles.Add(New ReportRole(4))
+        storage.SetData(report, report.ReportId.ToString())
+        CommunicationModule.CurrentBmsClient = New BmsClient(path)
+        info = CommunicationModule.CurrentBmsClient.CreateSession().FindObject(Of ReportInfo)(ReportInfo.Fields.GUID = New OperandValue(report.ReportId))
+        Assert.Equal({"Sales"}, info.UserRoles.Select(Function(r) r.Title).ToArray())
     End Sub
 
     <Fact>

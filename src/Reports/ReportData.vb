@@ -136,8 +136,11 @@ Public Class ReportData
         rptInfo.ShowInMonitor = ShowInMonitor
         rptInfo.ShowInMain = ShowInMain
 
-        ' Roles are only added, so roles already on an existing record remain. IDs with no
+        ' The record gets the report's roles: roles no longer listed are removed. IDs with no
         ' matching UserRole are skipped.
+        For Each role In rptInfo.UserRoles.ToList
+            If Not Roles.Any(Function(r) r.RoleId = role.ID) Then rptInfo.UserRoles.Remove(role)
+        Next
         For Each r In Roles
             Dim role As UserRole = mgr.GetObjectByKey(Of UserRole)(r.RoleId)
             If Not role Is Nothing Then
